@@ -240,8 +240,118 @@ B1:         If tbActOverMail.Text.Substring(aa, 1) = "A" Or tbActOverMail.Text.S
         ini.Write("General", "SizY", Me.Size.Height)
     End Sub
 
-    Private Sub KryptonLinkLabel1_LinkClicked(sender As System.Object, e As System.EventArgs)
+    Private Sub KryptonLinkLabel1_LinkClicked(sender As System.Object, e As System.EventArgs) Handles KryptonLinkLabel1.LinkClicked
         KryptonMessageBox.Show("V případě problémů s výkonem doporučeno vypnout." & vbCrLf & _
                                              "Tato změna se projeví při příštím startu programu.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    ''' <summary>
+    ''' Applies to the stored key the rules that the offline activation applies: its digits without
+    ''' "-", the first two divide the rest, and the quotient, padded as there, ends in the program's
+    ''' mark or 9999. No key, or one that can't be read, leaves the program not activated.
+    ''' </summary>
+    Public Sub KontrolaAktivace()
+        Try
+            Dim klic As String = ini.ReadString("Activate", "Key", "").Replace("-", "")
+            klic = Int(klic.Remove(0, 2)) / Int(klic.Substring(0, 2))
+            If klic.Length >= 9 Then klic = klic.PadLeft(12, "0"c)
+            If klic.Substring(8, 4) = oznaceniprogramu Or klic.Substring(8, 4) = "9999" Then
+                aktivováno = -1
+            Else
+                aktivováno = 0
+            End If
+        Catch ex As Exception
+            aktivováno = 0
+        End Try
+    End Sub
+
+    Public Sub FinKontrolaAktivace()
+        Posuň(SlideAktiv_img, aktivováno = -1)
+        Posuň(SlideAktivace, aktivováno = -1)
+        For Each ovladač As Control In {btnAktOnline, KryptonButton6, btnUložitKlíč, tbActOverMail, tbActOverKlic}
+            ovladač.Enabled = aktivováno <> -1
+        Next
+    End Sub
+
+    ''' <summary>Adds Gen_ok_2 or Gen_ko_2 to the slider and shows it.</summary>
+    Private Sub Posuň(ByVal slider As DevExpress.XtraEditors.Controls.ImageSlider, ByVal v_pořádku As Boolean)
+        slider.Images.Add(If(v_pořádku, My.Resources.Gen_ok_2, My.Resources.Gen_ko_2))
+        slider.SlideNext()
+    End Sub
+
+    ''' <summary>Restores the window options from set.ini and applies them through their handlers.</summary>
+    Private Sub NačtiNastavení()
+        tbPrůhlednost.Value = ini.ReadString("General", "Opac", "99")
+        chbOnTop.Checked = ini.ReadString("General", "OnTop", "False")
+        chbOnTask.Checked = ini.ReadString("General", "OnTask", "True")
+        chbGrEff.Checked = ini.ReadString("General", "GrEff", "True")
+        tbPrůhlednost_ValueChanged(tbPrůhlednost, EventArgs.Empty)
+        chbOnTop_CheckedChanged(chbOnTop, EventArgs.Empty)
+        chbOnTask_CheckedChanged(chbOnTask, EventArgs.Empty)
+        chbGrEff_CheckedChanged(chbGrEff, EventArgs.Empty)
+        If ini.ReadString("General", "LocX", "") <> "" Then
+            Me.StartPosition = FormStartPosition.Manual
+            Me.Location = New Point(ini.ReadString("General", "LocX", ""), ini.ReadString("General", "LocY", ""))
+        End If
+        If ini.ReadString("General", "SizX", "") <> "" Then
+            Me.Size = New Size(ini.ReadString("General", "SizX", ""), ini.ReadString("General", "SizY", ""))
+        End If
+    End Sub
+
+    Private Sub Form1_Shown(sender As System.Object, e As System.EventArgs) Handles Me.Shown
+        If Not setGraphicsEffects Then Exit Sub
+        Dim průhlednost As Double = Me.Opacity
+        For krok As Integer = 1 To 10
+            Me.Opacity = průhlednost * krok / 10
+            Me.Refresh()
+            Thread.Sleep(30)
+        Next
+    End Sub
+
+    Private Sub ButtonSpecAny4_Click(sender As System.Object, e As System.EventArgs) Handles ButtonSpecAny4.Click
+        Try
+            System.Diagnostics.Process.Start(adresaNápovědy)
+        Catch ex As Exception
+            KryptonMessageBox.Show("Nelze otevřít webovou stránku: " + ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub timAktualizace_Tick(sender As System.Object, e As System.EventArgs) Handles timAktualizace.Tick
+        timAktualizace.Enabled = False
+        Try
+            netverze = New Net.WebClient().DownloadString("http://products.example/download/gcl.txt").Trim()
+            If New Version(netverze) > New Version(pcverze) Then
+                Aktualizovat = 1
+                lblAktualizovat.Text = "Je k dispozici nová verze " & netverze
+                btnAktualizovat.Visible = True
+            Else
+                Aktualizovat = 0
+                lblAktualizovat.Text = "Používáte nejnovější verzi"
+            End If
+        Catch ex As Exception
+            Aktualizovat = -1
+            lblAktualizovat.Text = "Novou verzi se nepodařilo zjistit"
+        End Try
+        Posuň(SlideAktual_img, Aktualizovat = 0)
+        timStavProgramu.Enabled = True
+    End Sub
+
+    Private Sub timStavProgramu_Tick(sender As System.Object, e As System.EventArgs) Handles timStavProgramu.Tick
+        timStavProgramu.Enabled = False
+        Posuň(SlideAktualizace, Aktualizovat = 0)
+        Posuň(SlideAktivace, aktivováno = -1)
+        If Aktualizovat <> 0 Or aktivováno <> -1 Then
+            panStavProgramu.Visible = True
+            btnVyřešit.Enabled = True
+        End If
+    End Sub
+
+    Private Sub btnVyřešit_Click(sender As System.Object, e As System.EventArgs) Handles btnVyřešit.Click
+        XtraTabControl1.SelectedTabPage = XtraTabPage10
+        panStavProgramu.Visible = False
+    End Sub
+
+    Private Sub ButtonSpecAny1_Click(sender As System.Object, e As System.EventArgs) Handles ButtonSpecAny1.Click
+        panStavProgramu.Visible = False
     End Sub
 End Class

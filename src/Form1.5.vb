@@ -581,4 +581,80 @@ Partial Public Class Form1
 
 #End Region
 
+#Region "Položky a kategorie"
+
+    ''' <summary>The slot fields kept in items.ini; each key is the prefix without "tx" or "cb".</summary>
+    Private ReadOnly polePoložky As String() = {"txNam", "txAdr", "txPar", "cbKat", "txIko"}
+
+    Private Sub NačtiPoložky()
+        For i As Integer = 1 To 10
+            Dim číslo As String = i.ToString("00")
+            For Each pole In polePoložky
+                Prvek(pole, číslo).Text = iniI.ReadString(číslo, pole.Substring(2), "")
+            Next
+            CType(Prvek("chbtnPov", číslo), KryptonCheckBox).Checked = iniI.ReadString(číslo, "Pov", "False")
+            chbtnPov_CheckedChanged(Prvek("chbtnPov", číslo), EventArgs.Empty)
+        Next
+    End Sub
+
+    Private Sub ButtonSpecAny2_Click(sender As System.Object, e As System.EventArgs) Handles ButtonSpecAny2.Click
+        For i As Integer = 1 To 10
+            Dim číslo As String = i.ToString("00")
+            For Each pole In polePoložky
+                iniI.Write(číslo, pole.Substring(2), Prvek(pole, číslo).Text)
+            Next
+            iniI.Write(číslo, "Pov", CType(Prvek("chbtnPov", číslo), KryptonCheckBox).Checked)
+        Next
+        zápsiJumplistu()
+    End Sub
+
+    Private Sub chbtnPov_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chbtnPov01.CheckedChanged, chbtnPov02.CheckedChanged, _
+        chbtnPov03.CheckedChanged, chbtnPov04.CheckedChanged, chbtnPov05.CheckedChanged, chbtnPov06.CheckedChanged, chbtnPov07.CheckedChanged, _
+        chbtnPov08.CheckedChanged, chbtnPov09.CheckedChanged, chbtnPov10.CheckedChanged
+        For Each pole In polePoložky
+            Prvek(pole, sender.Name.Substring(8)).Enabled = sender.Checked
+        Next
+    End Sub
+
+    Private Sub NačtiKategorie()
+        For i As Integer = 1 To iniK.ReadString("Kategorie", "Pocet", "0")
+            lbKategorie.Items.Add(iniK.ReadString("Kategorie", i, ""))
+        Next
+        NabídniKategorie()
+    End Sub
+
+    ''' <summary>Refills every slot's category box from lbKategorie; each box keeps its text.</summary>
+    Private Sub NabídniKategorie()
+        For i As Integer = 1 To 10
+            Dim kategorie As KryptonComboBox = Prvek("cbKat", i.ToString("00"))
+            Dim text As String = kategorie.Text
+            kategorie.Items.Clear()
+            For Each název In lbKategorie.Items
+                kategorie.Items.Add(název)
+            Next
+            kategorie.Text = text
+        Next
+    End Sub
+
+    Private Sub UložKategorie()
+        iniK.Write("Kategorie", "Pocet", lbKategorie.Items.Count)
+        For i As Integer = 1 To lbKategorie.Items.Count
+            iniK.Write("Kategorie", i, lbKategorie.Items(i - 1))
+        Next
+        NabídniKategorie()
+    End Sub
+
+    Private Sub KryptonButton5_Click(sender As System.Object, e As System.EventArgs) Handles KryptonButton5.Click
+        lbKategorie.Items.Add(tbAddKategorii.Text)
+        tbAddKategorii.Text = ""
+        UložKategorie()
+    End Sub
+
+    Private Sub KryptonButton4_Click(sender As System.Object, e As System.EventArgs) Handles KryptonButton4.Click
+        lbKategorie.Items.Remove(lbKategorie.SelectedItem)
+        UložKategorie()
+    End Sub
+
+#End Region
+
 End Class

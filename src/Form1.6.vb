@@ -7,10 +7,42 @@ Partial Public Class Form1
     Inherits KryptonForm
 
 
+#Region "List 01 - 05"
+
+    ''' <summary>As txAdr07_TextChanged to txAdr10_TextChanged do, for the field that raised it.</summary>
+    Private Sub txAdr_TextChanged(sender As System.Object, e As System.EventArgs) Handles txAdr01.TextChanged, _
+        txAdr02.TextChanged, txAdr03.TextChanged, txAdr04.TextChanged, txAdr05.TextChanged, txAdr06.TextChanged
+        Dim pole As KryptonTextBox = sender
+        If pole.Text.Length = 0 Then Exit Sub
+        Dim existuje As Boolean = My.Computer.FileSystem.FileExists(pole.Text) Or My.Computer.FileSystem.DirectoryExists(pole.Text)
+        pole.StateCommon.Back.Color1 = If(existuje, Color.Honeydew, Color.LavenderBlush)
+    End Sub
+
+    ''' <summary>As txIko06_TextChanged to txIko10_TextChanged do, for the field that raised it.</summary>
+    Private Sub txIko_TextChanged(sender As System.Object, e As System.EventArgs) Handles txIko01.TextChanged, _
+        txIko02.TextChanged, txIko03.TextChanged, txIko04.TextChanged, txIko05.TextChanged
+        Dim pole As KryptonTextBox = sender
+        Dim náhled As DevExpress.XtraEditors.Controls.ImageSlider = Prvek("panA", pole.Name.Substring(5) & "image")
+        Dim oldColor = pole.StateCommon.Back.Color1
+        If pole.Text.Length = 0 Then Exit Sub
+        If Not pole.Text.EndsWith(".exe") And Not pole.Text.EndsWith(".ico") Then
+            pole.StateCommon.Back.Color1 = Color.LavenderBlush
+            náhled.Images.Add(My.Resources.point_header)
+        ElseIf Not My.Computer.FileSystem.FileExists(pole.Text) Then
+            pole.StateCommon.Back.Color1 = Color.LavenderBlush
+            If oldColor <> Color.LavenderBlush Then náhled.Images.Add(My.Resources.point_header)
+        Else
+            pole.StateCommon.Back.Color1 = Color.Honeydew
+            náhled.Images.Add(Me.iconimage(pole.Text, 50, 50))
+        End If
+        náhled.SlideNext()
+    End Sub
+#End Region
+
 #Region "List 06"
 
 
-    Private Sub txIko06_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub txIko06_TextChanged(sender As System.Object, e As System.EventArgs) Handles txIko06.TextChanged
 
         With txIko06
             Dim oldColor = .StateCommon.Back.Color1
@@ -45,7 +77,7 @@ Partial Public Class Form1
         End With
     End Sub
 
-    Private Sub txAdr07_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub txAdr07_TextChanged(sender As System.Object, e As System.EventArgs) Handles txAdr07.TextChanged
         With txAdr07
             If .Text.Length = 0 Then
                 Exit Sub
@@ -62,7 +94,7 @@ Partial Public Class Form1
 #Region "List 07"
 
 
-    Private Sub txIko07_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub txIko07_TextChanged(sender As System.Object, e As System.EventArgs) Handles txIko07.TextChanged
 
         With txIko07
             Dim oldColor = .StateCommon.Back.Color1
@@ -97,7 +129,7 @@ Partial Public Class Form1
         End With
     End Sub
 
-    Private Sub txAdr08_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub txAdr08_TextChanged(sender As System.Object, e As System.EventArgs) Handles txAdr08.TextChanged
         With txAdr08
             If .Text.Length = 0 Then
                 Exit Sub
@@ -114,7 +146,7 @@ Partial Public Class Form1
 #Region "List 08"
 
 
-    Private Sub txIko08_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub txIko08_TextChanged(sender As System.Object, e As System.EventArgs) Handles txIko08.TextChanged
 
         With txIko08
             Dim oldColor = .StateCommon.Back.Color1
@@ -149,7 +181,7 @@ Partial Public Class Form1
         End With
     End Sub
 
-    Private Sub txAdr09_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub txAdr09_TextChanged(sender As System.Object, e As System.EventArgs) Handles txAdr09.TextChanged
         With txAdr09
             If .Text.Length = 0 Then
                 Exit Sub
@@ -166,7 +198,7 @@ Partial Public Class Form1
 #Region "List 09"
 
 
-    Private Sub txIko09_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub txIko09_TextChanged(sender As System.Object, e As System.EventArgs) Handles txIko09.TextChanged
 
         With txIko09
             Dim oldColor = .StateCommon.Back.Color1
@@ -218,7 +250,7 @@ Partial Public Class Form1
 #Region "List 10"
 
 
-    Private Sub txIko10_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub txIko10_TextChanged(sender As System.Object, e As System.EventArgs) Handles txIko10.TextChanged
 
         With txIko10
             Dim oldColor = .StateCommon.Back.Color1
@@ -301,7 +333,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub txAdr03_DragOver(sender As Object, e As DragEventArgs) Handles txAdr03.DragOver, _
-        txAdr10.DragOver, txIko03.DragOver, txIko04.DragOver
+        txAdr10.DragOver, txIko03.DragOver, txIko04.DragOver, txAdr02.DragOver, txAdr04.DragOver, txAdr05.DragOver, _
+        txAdr06.DragOver, txAdr07.DragOver, txAdr08.DragOver, txAdr09.DragOver, txIko01.DragOver, txIko02.DragOver, _
+        txIko05.DragOver, txIko06.DragOver, txIko07.DragOver, txIko08.DragOver, txIko09.DragOver, txIko10.DragOver
         e.Effect = DragDropEffects.Copy
     End Sub
 
@@ -361,7 +395,7 @@ Partial Public Class Form1
         End With
     End Sub
 
-    Private Sub txAdr04_DragDrop(sender As Object, e As DragEventArgs)
+    Private Sub txAdr04_DragDrop(sender As Object, e As DragEventArgs) Handles txAdr04.DragDrop
         With txAdr04
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
@@ -381,7 +415,7 @@ Partial Public Class Form1
             End Try
         End With
     End Sub
-    Private Sub txAdr05_DragDrop(sender As Object, e As DragEventArgs)
+    Private Sub txAdr05_DragDrop(sender As Object, e As DragEventArgs) Handles txAdr05.DragDrop
         With txAdr05
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
@@ -391,7 +425,7 @@ Partial Public Class Form1
             End Try
         End With
     End Sub
-    Private Sub txIko05_DragDrop(sender As Object, e As DragEventArgs)
+    Private Sub txIko05_DragDrop(sender As Object, e As DragEventArgs) Handles txIko05.DragDrop
         With txIko05
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
@@ -401,7 +435,7 @@ Partial Public Class Form1
             End Try
         End With
     End Sub
-    Private Sub txAdr06_DragDrop(sender As Object, e As DragEventArgs)
+    Private Sub txAdr06_DragDrop(sender As Object, e As DragEventArgs) Handles txAdr06.DragDrop
         With txAdr06
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
@@ -411,7 +445,7 @@ Partial Public Class Form1
             End Try
         End With
     End Sub
-    Private Sub txIko06_DragDrop(sender As Object, e As DragEventArgs)
+    Private Sub txIko06_DragDrop(sender As Object, e As DragEventArgs) Handles txIko06.DragDrop
         With txIko06
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
@@ -421,7 +455,7 @@ Partial Public Class Form1
             End Try
         End With
     End Sub
-    Private Sub txAdr07_DragDrop(sender As Object, e As DragEventArgs)
+    Private Sub txAdr07_DragDrop(sender As Object, e As DragEventArgs) Handles txAdr07.DragDrop
         With txAdr07
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
@@ -431,7 +465,7 @@ Partial Public Class Form1
             End Try
         End With
     End Sub
-    Private Sub txIko07_DragDrop(sender As Object, e As DragEventArgs)
+    Private Sub txIko07_DragDrop(sender As Object, e As DragEventArgs) Handles txIko07.DragDrop
         With txIko07
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
@@ -441,7 +475,7 @@ Partial Public Class Form1
             End Try
         End With
     End Sub
-    Private Sub txAdr08_DragDrop(sender As Object, e As DragEventArgs)
+    Private Sub txAdr08_DragDrop(sender As Object, e As DragEventArgs) Handles txAdr08.DragDrop
         With txAdr08
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
@@ -451,7 +485,7 @@ Partial Public Class Form1
             End Try
         End With
     End Sub
-    Private Sub txIko08_DragDrop(sender As Object, e As DragEventArgs)
+    Private Sub txIko08_DragDrop(sender As Object, e As DragEventArgs) Handles txIko08.DragDrop
         With txIko08
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
@@ -461,7 +495,7 @@ Partial Public Class Form1
             End Try
         End With
     End Sub
-    Private Sub txAdr09_DragDrop(sender As Object, e As DragEventArgs)
+    Private Sub txAdr09_DragDrop(sender As Object, e As DragEventArgs) Handles txAdr09.DragDrop
         With txAdr09
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
@@ -471,8 +505,19 @@ Partial Public Class Form1
             End Try
         End With
     End Sub
-    Private Sub txIko09_DragDrop(sender As Object, e As DragEventArgs)
+    Private Sub txIko09_DragDrop(sender As Object, e As DragEventArgs) Handles txIko09.DragDrop
         With txIko09
+            Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
+            Try
+                .Text = getShorcutPath(files.GetValue(0))
+            Catch ex As Exception
+                .Text = files.GetValue(0)
+            End Try
+        End With
+    End Sub
+
+    Private Sub txAdr10_DragDrop(sender As Object, e As DragEventArgs) Handles txAdr10.DragDrop, txIko10.DragDrop
+        With CType(sender, KryptonTextBox)
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
                 .Text = getShorcutPath(files.GetValue(0))

@@ -153,20 +153,11 @@ Partial Public Class Form1
     Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
 
     ''' <summary>
-    ''' Both fields start as Nothing rather than an empty string. The VB = operator treats Nothing
-    ''' as equal to "", but calling a member such as Length or Trim on them before assignment throws
+    ''' This field starts as Nothing rather than an empty string. The VB = operator treats Nothing
+    ''' as equal to "", but calling a member such as Length or Trim on it before assignment throws
     ''' NullReferenceException.
     ''' </summary>
     Public netverze As String
-    Public iniI As workIni.IniReader
-    Public iniK As workIni.IniReader
-    ''' <summary>
-    ''' SByte holds only -128 to 127 and reads 0 until set. With overflow checks on, as they are by
-    ''' default in VB, assigning a value outside that range throws OverflowException.
-    ''' </summary>
-    Public aktivováno As SByte
-    Public Aktualizovat As SByte
-    Public actPointPage As String
 
     ''' <summary>
     ''' Jump list items added through this object are not shown on the taskbar until Refresh is

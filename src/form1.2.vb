@@ -20,12 +20,28 @@ Partial Public Class Form1
 
 
     Public timOProgramu_ID_mess As Integer = 0
+    Private Const adresaNápovědy As String = "http://products.example/napoveda/"
     Private setGraphicsEffects As Boolean = True
     Private vyvoláníNeaktivace As Boolean = False
 
     Public Sub New()
         InitializeComponent()
     End Sub
+
+    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
+        MYjumplist = Microsoft.WindowsAPICodePack.Taskbar.JumpList.CreateJumpList()
+        NačtiKategorie()
+        NačtiPoložky()
+        KontrolaAktivace()
+        FinKontrolaAktivace()
+        NačtiNastavení()
+        WebBrowser2.Navigate(adresaNápovědy)
+    End Sub
+
+    ''' <summary>The slot control of the given prefix and two-digit suffix, such as txNam and 01.</summary>
+    Private Function Prvek(ByVal předpona As String, ByVal číslo As String) As Control
+        Return Me.Controls.Find(předpona & číslo, True)(0)
+    End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
