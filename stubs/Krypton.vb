@@ -6,7 +6,6 @@ Imports System.ComponentModel
 Namespace ComponentFactory.Krypton.Toolkit
 
     Public Enum ButtonStyle
-        Standalone
         Custom1
     End Enum
 
@@ -27,12 +26,10 @@ Namespace ComponentFactory.Krypton.Toolkit
     End Enum
 
     Public Enum PaletteColorStyle
-        Solid
         Dashed
     End Enum
 
     <Flags()> Public Enum PaletteDrawBorders
-        None = 0
         Top = 1
         Bottom = 2
         Left = 4
@@ -40,20 +37,16 @@ Namespace ComponentFactory.Krypton.Toolkit
     End Enum
 
     Public Enum PaletteModeManager
-        ProfessionalSystem
         Custom
     End Enum
 
     Public Enum PaletteRelativeAlign
-        Near
         Center
         Far
     End Enum
 
     Public Enum PaletteTrackBarSize
         Small
-        Medium
-        Large
     End Enum
 
     ''' <summary>Background colours; Color1 paints the owning control.</summary>
