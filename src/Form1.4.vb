@@ -279,7 +279,10 @@ B1:         If tbActOverMail.Text.Substring(aa, 1) = "A" Or tbActOverMail.Text.S
         slider.SlideNext()
     End Sub
 
-    ''' <summary>Restores the window options from set.ini and applies them through their handlers.</summary>
+    ''' <summary>
+    ''' Restores the window options from set.ini and applies them through their handlers, before the
+    ''' window is created: mono makes a second window when ShowInTaskbar changes while it is shown.
+    ''' </summary>
     Private Sub NačtiNastavení()
         tbPrůhlednost.Value = ini.ReadString("General", "Opac", "99")
         chbOnTop.Checked = ini.ReadString("General", "OnTop", "False")
@@ -299,13 +302,18 @@ B1:         If tbActOverMail.Text.Substring(aa, 1) = "A" Or tbActOverMail.Text.S
     End Sub
 
     Private Sub Form1_Shown(sender As System.Object, e As System.EventArgs) Handles Me.Shown
-        If Not setGraphicsEffects Then Exit Sub
-        Dim průhlednost As Double = Me.Opacity
-        For krok As Integer = 1 To 10
-            Me.Opacity = průhlednost * krok / 10
-            Me.Refresh()
-            Thread.Sleep(30)
-        Next
+        If setGraphicsEffects Then
+            Dim průhlednost As Double = Me.Opacity
+            For krok As Integer = 1 To 10
+                Me.Opacity = průhlednost * krok / 10
+                Me.Refresh()
+                Thread.Sleep(30)
+            Next
+        End If
+        ' Mono hands "always on top" to the window manager only for a shown window, and a change of
+        ' opacity takes it back.
+        Me.TopMost = False
+        Me.TopMost = chbOnTop.Checked
     End Sub
 
     Private Sub ButtonSpecAny4_Click(sender As System.Object, e As System.EventArgs) Handles ButtonSpecAny4.Click

@@ -605,6 +605,7 @@ Partial Public Class Form1
             Next
             iniI.Write(číslo, "Pov", CType(Prvek("chbtnPov", číslo), KryptonCheckBox).Checked)
         Next
+        MYjumplist = JumpList.CreateJumpList()
         zápsiJumplistu()
     End Sub
 

@@ -26,15 +26,14 @@ Partial Public Class Form1
 
     Public Sub New()
         InitializeComponent()
+        KontrolaAktivace()
+        NačtiNastavení()
     End Sub
 
     Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
-        MYjumplist = Microsoft.WindowsAPICodePack.Taskbar.JumpList.CreateJumpList()
         NačtiKategorie()
         NačtiPoložky()
-        KontrolaAktivace()
         FinKontrolaAktivace()
-        NačtiNastavení()
         WebBrowser2.Navigate(adresaNápovědy)
     End Sub
 

@@ -329,6 +329,13 @@ Namespace ComponentFactory.Krypton.Toolkit
             Values = New ContentValues(Me)
             AutoSize = True
         End Sub
+
+        ''' <summary>The image and the text side by side, as the real label lays them out.</summary>
+        Public Overrides Function GetPreferredSize(proposedSize As Size) As Size
+            Dim size = MyBase.GetPreferredSize(proposedSize)
+            If Image Is Nothing Then Return size
+            Return New Size(size.Width + Image.Width, Math.Max(size.Height, Image.Height))
+        End Function
     End Class
 
     Public Class KryptonLinkLabel
@@ -403,6 +410,11 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public Property BackStyle As PaletteBackStyle
         Public Property DrawBackground As Boolean
         Public Property TrackBarSize As PaletteTrackBarSize
+
+        ''' <summary>Keeps the designer's size; mono's TrackBar sizes itself 45 px high.</summary>
+        Public Sub New()
+            AutoSize = False
+        End Sub
     End Class
 
     Public Class KryptonBorderEdge
@@ -413,14 +425,17 @@ Namespace ComponentFactory.Krypton.Toolkit
         End Sub
     End Class
 
-    ''' <summary>A modal box with the text and an OK button, the only buttons the program asks for.</summary>
+    ''' <summary>A modal box with the text and an OK button, the only buttons the program asks for, sized to fit the text.</summary>
     Public NotInheritable Class KryptonMessageBox
         Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
-            Using box As New KryptonForm With {.Text = caption, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink,
+            Using box As New KryptonForm With {.Text = caption,
                     .FormBorderStyle = FormBorderStyle.FixedDialog, .StartPosition = FormStartPosition.CenterParent,
                     .MinimizeBox = False, .MaximizeBox = False, .ShowInTaskbar = False}
-                Dim ok As New Button With {.Text = "OK", .DialogResult = DialogResult.OK, .Dock = DockStyle.Bottom}
-                box.Controls.Add(New Label With {.Text = text, .AutoSize = True, .Padding = New Padding(12), .Dock = DockStyle.Top})
+                Dim ok As New Button With {.Text = "OK", .DialogResult = DialogResult.OK, .Dock = DockStyle.Bottom, .Height = 30}
+                Dim label As New Label With {.Text = text, .Padding = New Padding(12), .Dock = DockStyle.Fill}
+                Dim textSize = TextRenderer.MeasureText(text, label.Font)
+                box.ClientSize = New Size(Math.Max(textSize.Width + 40, 240), textSize.Height + 24 + ok.Height + 8)
+                box.Controls.Add(label)
                 box.Controls.Add(ok)
                 box.AcceptButton = ok
                 Return box.ShowDialog()

@@ -13,6 +13,7 @@ Public Class Nastavení
             okno.Close()
         End Using
         Using okno = Spusť()
+            Assert.Equal(1, Oken)
             Assert.Equal(60, okno.tbPrůhlednost.Value)
             Assert.Equal(0.6, okno.Opacity, 2)
             Assert.True(okno.chbOnTop.Checked)

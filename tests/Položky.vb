@@ -26,6 +26,7 @@ Public Class Položky
             okno.txIko01.Text = Cíl()
             Vyplň(okno, "02", "Chybí", Path.Combine(Složka, "neni.exe"), "Hry")
             Ulož(okno)
+            Ulož(okno)
 
             Dim položky As New IniReader(Path.Combine(Složka, "items.ini"))
             Assert.Equal("Editor", položky.ReadString("01", "Nam", ""))

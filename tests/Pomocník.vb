@@ -15,10 +15,15 @@ Public Module Pomocník
         Next
     End Sub
 
+    ''' <summary>How many windows the last Spusť made for its Form1: mono makes another when ShowInTaskbar changes while it is shown.</summary>
+    Public Property Oken As Integer
+
     ''' <summary>Opens a new Form1 once the last window's messages are done (mono may hand them on).</summary>
     Public Function Spusť() As Gold_CsList.Form1
         Počkej(Function() False, 1)
         Dim okno As New Gold_CsList.Form1()
+        Oken = 0
+        AddHandler okno.HandleCreated, Sub() Oken += 1
         okno.Show()
         Application.DoEvents()
         Return okno
