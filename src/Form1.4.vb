@@ -192,7 +192,7 @@ B1:         If tbActOverMail.Text.Substring(aa, 1) = "A" Or tbActOverMail.Text.S
 
     Private Sub brnAktualizovat_Click(sender As System.Object, e As System.EventArgs) Handles btnAktualizovat.Click
         Try
-            Dim trmppp As New WebBrowser
+            Static trmppp As New WebBrowser
             trmppp.Url = New Uri("http://products.example/download/gcl.exe")
         Catch ex As Exception
             KryptonMessageBox.Show("Chyba: " + ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
