@@ -190,10 +190,10 @@ B1:         If tbActOverMail.Text.Substring(aa, 1) = "A" Or tbActOverMail.Text.S
         timOProgramu.Enabled = True
     End Sub
 
-    Private Sub brnAktualizovat_Click(sender As System.Object, e As System.EventArgs) Handles btnAktualizovat.Click
+    Private Sub btnAktualizovat_Click(sender As System.Object, e As System.EventArgs) Handles btnAktualizovat.Click
         Try
-            Static trmppp As New WebBrowser
-            trmppp.Url = New Uri("http://products.example/download/gcl.exe")
+            Static prohlížečAktualizace As New WebBrowser
+            prohlížečAktualizace.Url = New Uri("http://products.example/download/gcl.exe")
         Catch ex As Exception
             KryptonMessageBox.Show("Chyba: " + ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -297,7 +297,7 @@ Partial Public Class Form1
         End Try
     End Function
 
-    Public Function getShorcutPath(ByVal path As String) As String
+    Public Function getShortcutPath(ByVal path As String) As String
         Dim wsh
         wsh = CreateObject("WScript.Shell")
         Dim shortcut
@@ -321,7 +321,7 @@ Partial Public Class Form1
         With txAdr01
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
-                .Text = getShorcutPath(files.GetValue(0))
+                .Text = getShortcutPath(files.GetValue(0))
             Catch ex As Exception
                 .Text = files.GetValue(0)
             End Try
@@ -343,7 +343,7 @@ Partial Public Class Form1
         With txIko01
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
-                .Text = getShorcutPath(files.GetValue(0))
+                .Text = getShortcutPath(files.GetValue(0))
             Catch ex As Exception
                 .Text = files.GetValue(0)
             End Try
@@ -354,7 +354,7 @@ Partial Public Class Form1
         With txAdr02
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
-                .Text = getShorcutPath(files.GetValue(0))
+                .Text = getShortcutPath(files.GetValue(0))
             Catch ex As Exception
                 .Text = files.GetValue(0)
             End Try
@@ -365,7 +365,7 @@ Partial Public Class Form1
         With txIko02
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
-                .Text = getShorcutPath(files.GetValue(0))
+                .Text = getShortcutPath(files.GetValue(0))
             Catch ex As Exception
                 .Text = files.GetValue(0)
             End Try
@@ -376,7 +376,7 @@ Partial Public Class Form1
         With txAdr03
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
-                .Text = getShorcutPath(files.GetValue(0))
+                .Text = getShortcutPath(files.GetValue(0))
             Catch ex As Exception
                 .Text = files.GetValue(0)
             End Try
@@ -388,7 +388,7 @@ Partial Public Class Form1
         With txIko03
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
-                .Text = getShorcutPath(files.GetValue(0))
+                .Text = getShortcutPath(files.GetValue(0))
             Catch ex As Exception
                 .Text = files.GetValue(0)
             End Try
@@ -399,7 +399,7 @@ Partial Public Class Form1
         With txAdr04
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
-                .Text = getShorcutPath(files.GetValue(0))
+                .Text = getShortcutPath(files.GetValue(0))
             Catch ex As Exception
                 .Text = files.GetValue(0)
             End Try
@@ -409,7 +409,7 @@ Partial Public Class Form1
         With txIko04
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
-                .Text = getShorcutPath(files.GetValue(0))
+                .Text = getShortcutPath(files.GetValue(0))
             Catch ex As Exception
                 .Text = files.GetValue(0)
             End Try
@@ -419,7 +419,7 @@ Partial Public Class Form1
         With txAdr05
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
-                .Text = getShorcutPath(files.GetValue(0))
+                .Text = getShortcutPath(files.GetValue(0))
             Catch ex As Exception
                 .Text = files.GetValue(0)
             End Try
@@ -429,7 +429,7 @@ Partial Public Class Form1
         With txIko05
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
-                .Text = getShorcutPath(files.GetValue(0))
+                .Text = getShortcutPath(files.GetValue(0))
             Catch ex As Exception
                 .Text = files.GetValue(0)
             End Try
@@ -439,7 +439,7 @@ Partial Public Class Form1
         With txAdr06
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
-                .Text = getShorcutPath(files.GetValue(0))
+                .Text = getShortcutPath(files.GetValue(0))
             Catch ex As Exception
                 .Text = files.GetValue(0)
             End Try
@@ -449,7 +449,7 @@ Partial Public Class Form1
         With txIko06
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
-                .Text = getShorcutPath(files.GetValue(0))
+                .Text = getShortcutPath(files.GetValue(0))
             Catch ex As Exception
                 .Text = files.GetValue(0)
             End Try
@@ -459,7 +459,7 @@ Partial Public Class Form1
         With txAdr07
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
-                .Text = getShorcutPath(files.GetValue(0))
+                .Text = getShortcutPath(files.GetValue(0))
             Catch ex As Exception
                 .Text = files.GetValue(0)
             End Try
@@ -469,7 +469,7 @@ Partial Public Class Form1
         With txIko07
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
-                .Text = getShorcutPath(files.GetValue(0))
+                .Text = getShortcutPath(files.GetValue(0))
             Catch ex As Exception
                 .Text = files.GetValue(0)
             End Try
@@ -479,7 +479,7 @@ Partial Public Class Form1
         With txAdr08
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
-                .Text = getShorcutPath(files.GetValue(0))
+                .Text = getShortcutPath(files.GetValue(0))
             Catch ex As Exception
                 .Text = files.GetValue(0)
             End Try
@@ -489,7 +489,7 @@ Partial Public Class Form1
         With txIko08
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
-                .Text = getShorcutPath(files.GetValue(0))
+                .Text = getShortcutPath(files.GetValue(0))
             Catch ex As Exception
                 .Text = files.GetValue(0)
             End Try
@@ -499,7 +499,7 @@ Partial Public Class Form1
         With txAdr09
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
-                .Text = getShorcutPath(files.GetValue(0))
+                .Text = getShortcutPath(files.GetValue(0))
             Catch ex As Exception
                 .Text = files.GetValue(0)
             End Try
@@ -509,7 +509,7 @@ Partial Public Class Form1
         With txIko09
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
-                .Text = getShorcutPath(files.GetValue(0))
+                .Text = getShortcutPath(files.GetValue(0))
             Catch ex As Exception
                 .Text = files.GetValue(0)
             End Try
@@ -520,7 +520,7 @@ Partial Public Class Form1
         With CType(sender, KryptonTextBox)
             Dim files As Array = CType(e.Data.GetData("FileNameW", False), Array)
             Try
-                .Text = getShorcutPath(files.GetValue(0))
+                .Text = getShortcutPath(files.GetValue(0))
             Catch ex As Exception
                 .Text = files.GetValue(0)
             End Try
