@@ -1,7 +1,5 @@
 Imports System.Data.OleDb
-Imports ListForms
 Imports ComponentFactory.Krypton.Toolkit
-Imports Proloquo2Go
 Imports System.Deployment.Application
 
 Imports Microsoft.WindowsAPICodePack

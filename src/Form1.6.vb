@@ -50,7 +50,7 @@ Partial Public Class Form1
                 Exit Sub
             Else
                 Try
-                    If CBool(.Text.Substring(.Text.Length - 4, 4) = ".exe" Or .Text.Substring(.Text.Length - 4, 4) = ".ico") Then
+                    If .Text.Substring(.Text.Length - 4, 4) = ".exe" Or .Text.Substring(.Text.Length - 4, 4) = ".ico" Then
                     Else
                         .StateCommon.Back.Color1 = Color.LavenderBlush
                         panA06image.Images.Add(My.Resources.point_header)
@@ -102,7 +102,7 @@ Partial Public Class Form1
                 Exit Sub
             Else
                 Try
-                    If CBool(.Text.Substring(.Text.Length - 4, 4) = ".exe" Or .Text.Substring(.Text.Length - 4, 4) = ".ico") Then
+                    If .Text.Substring(.Text.Length - 4, 4) = ".exe" Or .Text.Substring(.Text.Length - 4, 4) = ".ico" Then
                     Else
                         .StateCommon.Back.Color1 = Color.LavenderBlush
                         panA07image.Images.Add(My.Resources.point_header)
@@ -154,7 +154,7 @@ Partial Public Class Form1
                 Exit Sub
             Else
                 Try
-                    If CBool(.Text.Substring(.Text.Length - 4, 4) = ".exe" Or .Text.Substring(.Text.Length - 4, 4) = ".ico") Then
+                    If .Text.Substring(.Text.Length - 4, 4) = ".exe" Or .Text.Substring(.Text.Length - 4, 4) = ".ico" Then
                     Else
                         .StateCommon.Back.Color1 = Color.LavenderBlush
                         panA08image.Images.Add(My.Resources.point_header)
@@ -206,7 +206,7 @@ Partial Public Class Form1
                 Exit Sub
             Else
                 Try
-                    If CBool(.Text.Substring(.Text.Length - 4, 4) = ".exe" Or .Text.Substring(.Text.Length - 4, 4) = ".ico") Then
+                    If .Text.Substring(.Text.Length - 4, 4) = ".exe" Or .Text.Substring(.Text.Length - 4, 4) = ".ico" Then
                     Else
                         .StateCommon.Back.Color1 = Color.LavenderBlush
                         panA09image.Images.Add(My.Resources.point_header)
@@ -258,7 +258,7 @@ Partial Public Class Form1
                 Exit Sub
             Else
                 Try
-                    If CBool(.Text.Substring(.Text.Length - 4, 4) = ".exe" Or .Text.Substring(.Text.Length - 4, 4) = ".ico") Then
+                    If .Text.Substring(.Text.Length - 4, 4) = ".exe" Or .Text.Substring(.Text.Length - 4, 4) = ".ico" Then
                     Else
                         .StateCommon.Back.Color1 = Color.LavenderBlush
                         panA10image.Images.Add(My.Resources.point_header)
@@ -288,21 +288,15 @@ Partial Public Class Form1
 
     Public Function iconimage(ByVal path As String, width As Integer, height As Integer) As Image
         Try
-            Dim bm As Icon = Icon.ExtractAssociatedIcon(path)
-            iconimage = bm.ToBitmap
-            Dim resbm As Image = iconimage
-            iconimage = New Bitmap(resbm, width, height)
+            iconimage = Icon.ExtractAssociatedIcon(path).ToBitmap
+            iconimage = New Bitmap(iconimage, width, height)
             ikona = iconimage
         Catch ex As Exception
         End Try
     End Function
 
     Public Function getShortcutPath(ByVal path As String) As String
-        Dim wsh
-        wsh = CreateObject("WScript.Shell")
-        Dim shortcut
-        shortcut = wsh.CreateShortcut(path)
-        Return shortcut.TargetPath
+        Return CreateObject("WScript.Shell").CreateShortcut(path).TargetPath
     End Function
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs)
